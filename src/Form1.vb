@@ -141,11 +141,14 @@ Public Class Form1
 
     Private Sub Button7_Click_1(sender As Object, e As EventArgs) Handles Button7.Click
         Memory_Names.Items.Add(IOName.Text)
+        Memory_Name_Aliase.Items.Add(IOName.Text)
         Update_LogixConditionList()
     End Sub
 
     Private Sub Button8_Click_1(sender As Object, e As EventArgs) Handles Button8.Click
-        Memory_Names.Items.Remove(Memory_Names.SelectedItem)
+        Dim SelectedName As Object = Memory_Names.SelectedItem
+        Memory_Names.Items.Remove(SelectedName)
+        Memory_Name_Aliase.Items.Remove(SelectedName)
         Update_LogixConditionList()
     End Sub
 
