@@ -3,6 +3,8 @@ Public Class StartTests
     Public Sub ShownFormPutsTheWholeSampleSketchOnArduinoCode()
         Using form As New Form1()
             form.Show()
+            Assert.Equal({"Arduino Pin Config", "Tag Config", "Tag Aliasing", "Logix Config", "Arduino Code Output", "Arduino_Advanced"},
+                         form.Tab_Configurator.TabPages.Cast(Of TabPage)().Select(Function(page) page.Text))
             Dim code As String = form.Arduino_Code.Text
             Assert.StartsWith(form.Logix_Top.Text, code)
             Assert.Contains("byte Input_Analog_Pins[Input_MAX] = {A15, A14", code)
