@@ -59,7 +59,7 @@ namespace ArduinoPLCConfiguator
             ClearTags();
             ClearAliase();
             ClearLogix();
-            CleanSetObjects();
+            UpdatePins();
         }
         private void ClearPins()
         {
@@ -156,7 +156,7 @@ namespace ArduinoPLCConfiguator
                                 "bool Memory_bool[16];\r\n\r\n" +
 
                                 "//Write Output Momory\r\n" +
-                                "bool Output_Digital[Input_MAX];\r\n\r\n" +
+                                "bool Output_Digital[Output_MAX];\r\n\r\n" +
 
                                 "//----------------------------------------------------------------------------------------------------------\r\n\r\n" +
                                 "void setup() {\r\n" +
@@ -256,12 +256,15 @@ namespace ArduinoPLCConfiguator
         private void Button7_Click_1(object sender, EventArgs e)
         {
             Memory_Names.Items.Add(IOName.Text);
+            Memory_Name_Aliase.Items.Add(IOName.Text);
             Update_LogixConditionList();
         }
 
         private void Button8_Click_1(object sender, EventArgs e)
         {
-            Memory_Names.Items.Remove(Memory_Names.SelectedItem);
+            var selected = Memory_Names.SelectedItem;
+            Memory_Names.Items.Remove(selected);
+            Memory_Name_Aliase.Items.Remove(selected);
             Update_LogixConditionList();
         }
 
@@ -404,18 +407,18 @@ namespace ArduinoPLCConfiguator
 
         private void Button1_Click(object sender, EventArgs e)
         {
-            if (TabControl_LogixType.SelectedIndex == 0)
+            if (TabControl_LogixType.SelectedTab == Tab_ST)
             {
                 Logix_ListBox.Items.Add(ST_Textbox.Text);
                 ST_Textbox.Text = "";
             }
-            if (TabControl_LogixType.SelectedIndex == 1)
+            if (TabControl_LogixType.SelectedTab == Tab_Ladder)
             {
                 switch (Case_Type.Text)
                 {
                     case "OTE":
                         var text = ConditionNum.Text;
-                        if (text == Convert.ToString(1)) Logix_ListBox.Items.Add(SetBitTo.Text + " " + Operation1.Text + "= " + Condition1.Text);
+                        if (text == Convert.ToString(1)) Logix_ListBox.Items.Add(SetBitTo.Text + " = " + Operation1.Text + " " + Condition1.Text);
                         else if (text == Convert.ToString(2)) Logix_ListBox.Items.Add(SetBitTo.Text + " = " + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text);
                         else if (text == Convert.ToString(3)) Logix_ListBox.Items.Add(SetBitTo.Text + " = " + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text +
                                                                 " " + Operation3.Text + " " + Condition3.Text);
