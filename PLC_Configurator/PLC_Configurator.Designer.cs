@@ -529,7 +529,7 @@ namespace ArduinoPLCConfiguator
             SaveFileDialog1.ShowDialog();
             if (SaveFileDialog1.FileName != "")
             {
-                var sw = My.MyProject.Computer.FileSystem.OpenTextFileWriter(SaveFileDialog1.FileName, true);
+                var sw = My.MyProject.Computer.FileSystem.OpenTextFileWriter(SaveFileDialog1.FileName, false);
                 sw.WriteLine(Analog_Input_Pins.Text);
                 sw.WriteLine(Digital_Input_Pins.Text);
                 sw.WriteLine(Digital_Output_Pins.Text);
@@ -565,7 +565,7 @@ namespace ArduinoPLCConfiguator
             SaveFileDialog1.ShowDialog();
             if (SaveFileDialog1.FileName != "")
             {
-                var sw = My.MyProject.Computer.FileSystem.OpenTextFileWriter(SaveFileDialog1.FileName, true);
+                var sw = My.MyProject.Computer.FileSystem.OpenTextFileWriter(SaveFileDialog1.FileName, false);
                 foreach (var obj in Input_Names.Items) sw.WriteLine(obj.ToString());
                 sw.WriteLine("Memory Tags");
                 foreach (var obj in Memory_Names.Items) sw.WriteLine(obj.ToString());
@@ -640,7 +640,7 @@ namespace ArduinoPLCConfiguator
             SaveFileDialog1.ShowDialog();
             if (SaveFileDialog1.FileName != "")
             {
-                var sw = My.MyProject.Computer.FileSystem.OpenTextFileWriter(SaveFileDialog1.FileName, true);
+                var sw = My.MyProject.Computer.FileSystem.OpenTextFileWriter(SaveFileDialog1.FileName, false);
                 foreach (var obj in Input_Aliased.Items) sw.WriteLine(obj.ToString());
                 sw.WriteLine("Memory Alias");
                 foreach (var obj in Memory_Aliased.Items) sw.WriteLine(obj.ToString());
@@ -711,7 +711,7 @@ namespace ArduinoPLCConfiguator
             SaveFileDialog1.ShowDialog();
             if (SaveFileDialog1.FileName != "")
             {
-                var sw = My.MyProject.Computer.FileSystem.OpenTextFileWriter(SaveFileDialog1.FileName, true);
+                var sw = My.MyProject.Computer.FileSystem.OpenTextFileWriter(SaveFileDialog1.FileName, false);
                 foreach (var obj in Logix_ListBox.Items) sw.WriteLine(obj.ToString());
                 sw.Close();
             }
@@ -746,7 +746,7 @@ namespace ArduinoPLCConfiguator
             SaveFileDialog1.ShowDialog();
             if (SaveFileDialog1.FileName != "")
             {
-                var sw = My.MyProject.Computer.FileSystem.OpenTextFileWriter(SaveFileDialog1.FileName, true);
+                var sw = My.MyProject.Computer.FileSystem.OpenTextFileWriter(SaveFileDialog1.FileName, false);
                 sw.WriteLine(Analog_Input_Pins.Text);
                 sw.WriteLine(Digital_Input_Pins.Text);
                 sw.WriteLine(Digital_Output_Pins.Text);
