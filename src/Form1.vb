@@ -13,13 +13,13 @@ Public Class Form1
         Operation1.Items.Add("NOT")
 
         Operation2.Items.Add("AND")
-        Operation2.Items.Add("NOT")
+        Operation2.Items.Add("AND NOT")
 
         Operation3.Items.Add("AND")
-        Operation3.Items.Add("NOT")
+        Operation3.Items.Add("AND NOT")
 
         Operation4.Items.Add("AND")
-        Operation4.Items.Add("NOT")
+        Operation4.Items.Add("AND NOT")
 
         ' Fills the code tab at startup from the sample rules and aliases set in the designer.
         UpdatePins()
@@ -309,19 +309,19 @@ Public Class Form1
 
         Dim Temparray As String()
         ' Each alias entry has the form "name = array[slot]", as written by Button20, so splitting
-        ' on " = " gives the tag in index 0 and its slot in index 1. Every occurrence of the tag
-        ' text is replaced, even inside longer words.
+        ' on " = " gives the tag in index 0 and its slot in index 1. Only whole tag names are
+        ' replaced, never the tag's text inside a longer name.
         For Each i1 As Object In Input_Aliased.Items
             Temparray = Split(i1.ToString(), " = ")
-            Logix_Mid_Bottom.Text = Replace(Logix_Mid_Bottom.Text, Temparray(0), Temparray(1))
+            If Temparray(0) <> "" Then Logix_Mid_Bottom.Text = Regex.Replace(Logix_Mid_Bottom.Text, "(?<!\w)" & Regex.Escape(Temparray(0)) & "(?!\w)", Function(m) Temparray(1))
         Next
         For Each i2 As Object In Memory_Aliased.Items
             Temparray = Split(i2.ToString(), " = ")
-            Logix_Mid_Bottom.Text = Replace(Logix_Mid_Bottom.Text, Temparray(0), Temparray(1))
+            If Temparray(0) <> "" Then Logix_Mid_Bottom.Text = Regex.Replace(Logix_Mid_Bottom.Text, "(?<!\w)" & Regex.Escape(Temparray(0)) & "(?!\w)", Function(m) Temparray(1))
         Next
         For Each i3 As Object In Output_Aliased.Items
             Temparray = Split(i3.ToString(), " = ")
-            Logix_Mid_Bottom.Text = Replace(Logix_Mid_Bottom.Text, Temparray(0), Temparray(1))
+            If Temparray(0) <> "" Then Logix_Mid_Bottom.Text = Regex.Replace(Logix_Mid_Bottom.Text, "(?<!\w)" & Regex.Escape(Temparray(0)) & "(?!\w)", Function(m) Temparray(1))
         Next
 
         ' Operator words are swapped after the alias pass, so they act on the final text. For

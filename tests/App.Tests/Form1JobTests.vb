@@ -53,12 +53,12 @@ Public Class Form1JobTests
     Public Sub TagAliasingAddsOnTheShownTabAndMovesTheSlotOn()
         Using form = ShownForm()
             form.Tab_Configurator.SelectedTab = form.Tab_IO_Config
-            form.IOName.Text = "Bit_Fill"
+            form.IOName.Text = "Bit_System_Running_2"
             form.Button7.PerformClick()
             form.Tab_Configurator.SelectedTab = form.Tab_IO_Aliasing
 
             form.Aliase_TabControl.SelectedIndex = 1
-            form.Memory_Name_Aliase.SelectedItem = "Bit_Fill"
+            form.Memory_Name_Aliase.SelectedItem = "Bit_System_Running_2"
             form.Arduino_Aliases.SelectedItem = "Memory_bool"
             form.Data_Location.SelectedIndex = 1
             form.Button20.PerformClick()
@@ -70,7 +70,7 @@ Public Class Form1JobTests
                 form.Output_Name_Aliase.SelectedItem = name
                 form.Button20.PerformClick()
             Next
-            Assert.Equal({"Bit_System_Running = Memory_bool[0]", "Bit_Fill = Memory_bool[1]"}, Texts(form.Memory_Aliased.Items))
+            Assert.Equal({"Bit_System_Running = Memory_bool[0]", "Bit_System_Running_2 = Memory_bool[1]"}, Texts(form.Memory_Aliased.Items))
             Assert.Equal({"Green_Light = Output_Digital[0]", "Red_Light = Output_Digital[1]", "Green_Light = Output_Digital[2]", "Red_Light = Output_Digital[3]"}, Texts(form.Output_Aliased.Items))
             Assert.Equal("4", form.Data_Location.Text)
 
@@ -79,8 +79,8 @@ Public Class Form1JobTests
             Assert.Equal({"Green_Light = Output_Digital[0]", "Red_Light = Output_Digital[1]", "Red_Light = Output_Digital[3]"}, Texts(form.Output_Aliased.Items))
             Assert.Equal(2, form.Input_Aliased.Items.Count)
 
-            ' The new memory bit is resolved in the sketch through its alias.
-            form.Logix_ListBox.Items.Add("Green_Light = Bit_Fill")
+            ' The new memory bit, whose name begins with an older one's, is resolved in the sketch through its own alias.
+            form.Logix_ListBox.Items.Add("Green_Light = Bit_System_Running_2")
             form.Tab_Configurator.SelectedTab = form.Tab_Logix_Configuration
             form.Button9.PerformClick()
             Assert.Contains("Output_Digital[0] = Memory_bool[1];", form.Arduino_Code.Text)
@@ -110,15 +110,17 @@ Public Class Form1JobTests
     Public Sub LogixConfigAddsRemovesAndRebuildsRules()
         Using form = ShownForm()
             form.Tab_Configurator.SelectedTab = form.Tab_Logix_Configuration
-            form.ConditionNum.SelectedItem = "2"
+            form.ConditionNum.SelectedItem = "3"
             form.Case_Type.SelectedItem = "OTE"
             form.SetBitTo.SelectedItem = "Green_Light"
             form.Operation1.SelectedItem = "NOT"
             form.Condition1.SelectedItem = "Start_PB"
             form.Operation2.SelectedItem = "AND"
             form.Condition2.SelectedItem = "Stop_PB"
+            form.Operation3.SelectedItem = "AND NOT"
+            form.Condition3.SelectedItem = "Bit_System_Running"
             form.Button1.PerformClick()
-            Assert.Equal("Green_Light = NOT Start_PB AND Stop_PB", form.Logix_ListBox.Items(4))
+            Assert.Equal("Green_Light = NOT Start_PB AND Stop_PB AND NOT Bit_System_Running", form.Logix_ListBox.Items(4))
 
             form.Logix_ListBox.SelectedIndex = 0
             form.Button2.PerformClick()
@@ -129,7 +131,7 @@ Public Class Form1JobTests
             Assert.Equal("if ( !Input_Analog[1] ) Memory_bool[0] = false;" & vbCrLf &
                          "Output_Digital[0] = Memory_bool[0];" & vbCrLf &
                          "Output_Digital[1] = !Memory_bool[0];" & vbCrLf &
-                         "Output_Digital[0] = !Input_Analog[0] && Input_Analog[1];" & vbCrLf, form.Logix_Mid_Bottom.Text)
+                         "Output_Digital[0] = !Input_Analog[0] && Input_Analog[1] && !Memory_bool[0];" & vbCrLf, form.Logix_Mid_Bottom.Text)
             Assert.Contains(form.Logix_Mid_Bottom.Text & vbCrLf & form.Logix_Bottom.Text, form.Arduino_Code.Text)
             Assert.DoesNotContain("if ( Input_Analog[1] && Input_Analog[0] )", form.Arduino_Code.Text)
         End Using
