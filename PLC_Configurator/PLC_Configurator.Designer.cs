@@ -1,4 +1,5 @@
 using System;
+using System.Text.RegularExpressions;
 using System.Windows.Forms;
 
 namespace ArduinoPLCConfiguator
@@ -43,13 +44,13 @@ namespace ArduinoPLCConfiguator
             Operation1.Items.Add("");
             Operation1.Items.Add("NOT");
             Operation2.Items.Add("AND");
-            Operation2.Items.Add("NOT");
+            Operation2.Items.Add("AND NOT");
             Operation3.Items.Add("AND");
-            Operation3.Items.Add("NOT");
+            Operation3.Items.Add("AND NOT");
             Operation4.Items.Add("AND");
-            Operation4.Items.Add("NOT");
+            Operation4.Items.Add("AND NOT");
             Operation5.Items.Add("AND");
-            Operation5.Items.Add("NOT");
+            Operation5.Items.Add("AND NOT");
 
             UpdatePins();
         }
@@ -380,19 +381,16 @@ namespace ArduinoPLCConfiguator
         private void Button10_Click_1(object sender, EventArgs e)
         {
             //add steps
-            if (Max_Step_Num.Text != "")
+            if (int.TryParse(Max_Step_Num.Text, out int num))
             {
-                var num = Convert.ToInt32(Max_Step_Num.Text);
                 Max_Step_Num.Text = Convert.ToString(num + 1);
             }
         }
 
         private void Max_Step_Num_TextChanged(object sender, EventArgs e)
         {
-            if (Max_Step_Num.Text != "")
+            if (int.TryParse(Max_Step_Num.Text, out int index))
             {
-                int index = Convert.ToInt32(Max_Step_Num.Text);
-
                 SFC_Current_Step.Items.Clear();
                 if (index > 0)
                 {
@@ -470,17 +468,17 @@ namespace ArduinoPLCConfiguator
             foreach (var obj in Input_Aliased.Items)
             {
                 string[] split = obj.ToString().Split(new string[] { " = " }, StringSplitOptions.None);
-                if (split[0] != "") Logix_Mid_Bottom.Text = Logix_Mid_Bottom.Text.Replace(split[0], split[1]);
+                if (split[0] != "") Logix_Mid_Bottom.Text = Regex.Replace(Logix_Mid_Bottom.Text, @"(?<!\w)" + Regex.Escape(split[0]) + @"(?!\w)", match => split[1]);
             }
             foreach (var obj in Memory_Aliased.Items)
             {
                 string[] split = obj.ToString().Split(new string[] { " = " }, StringSplitOptions.None);
-                if (split[0] != "") Logix_Mid_Bottom.Text = Logix_Mid_Bottom.Text.Replace(split[0], split[1]);
+                if (split[0] != "") Logix_Mid_Bottom.Text = Regex.Replace(Logix_Mid_Bottom.Text, @"(?<!\w)" + Regex.Escape(split[0]) + @"(?!\w)", match => split[1]);
             }
             foreach (var obj in Output_Aliased.Items)
             {
                 string[] split = obj.ToString().Split(new string[] { " = " }, StringSplitOptions.None);
-                if (split[0] != "") Logix_Mid_Bottom.Text = Logix_Mid_Bottom.Text.Replace(split[0], split[1]);
+                if (split[0] != "") Logix_Mid_Bottom.Text = Regex.Replace(Logix_Mid_Bottom.Text, @"(?<!\w)" + Regex.Escape(split[0]) + @"(?!\w)", match => split[1]);
             }
             Logix_Mid_Bottom.Text = Logix_Mid_Bottom.Text.Replace("AND", "&&");
             Logix_Mid_Bottom.Text = Logix_Mid_Bottom.Text.Replace("NOT ", "!");
