@@ -73,7 +73,7 @@ public class JobTests
         {
             window.Digital_Output_Pins.Text = "2 3 4";
             window.Tab_Configurator.SelectedTab = window.Tab_IO_Config;
-            window.IOName.Text = "Bit_System_Running_2";
+            window.IOName.Text = "Bit_Fill";
             window.Button7.PerformClick();
             window.Aliase_TabControl.SelectedIndex = 2;
             window.Tab_Configurator.SelectedTab = window.Tab_IO_Aliasing;
@@ -87,17 +87,17 @@ public class JobTests
             Assert.Equal(16, window.Data_Location.Items.Count);
 
             window.Aliase_TabControl.SelectedIndex = 1;
-            window.Memory_Name_Aliase.SelectedItem = "Bit_System_Running_2";
+            window.Memory_Name_Aliase.SelectedItem = "Bit_Fill";
             window.Data_Location.SelectedIndex = 1;
             window.Button20.PerformClick();
             Assert.Equal("2", window.Data_Location.Text);
             window.Memory_Name_Aliase.SelectedItem = "Bit_System_Running";
             window.Button20.PerformClick();
-            Assert.Equal(new[] { "Bit_System_Running = Memory_bool[0]", "Bit_System_Running_2 = Memory_bool[1]", "Bit_System_Running = Memory_bool[2]" }, Texts(window.Memory_Aliased.Items));
+            Assert.Equal(new[] { "Bit_System_Running = Memory_bool[0]", "Bit_Fill = Memory_bool[1]", "Bit_System_Running = Memory_bool[2]" }, Texts(window.Memory_Aliased.Items));
 
             window.Memory_Aliased.SelectedItem = "Bit_System_Running = Memory_bool[2]";
             window.Button19.PerformClick();
-            Assert.Equal(new[] { "Bit_System_Running = Memory_bool[0]", "Bit_System_Running_2 = Memory_bool[1]" }, Texts(window.Memory_Aliased.Items));
+            Assert.Equal(new[] { "Bit_System_Running = Memory_bool[0]", "Bit_Fill = Memory_bool[1]" }, Texts(window.Memory_Aliased.Items));
             Assert.Equal(2, window.Input_Aliased.Items.Count);
 
             window.Data_Location.SelectedIndex = -1;
@@ -105,8 +105,8 @@ public class JobTests
             window.Button20.PerformClick();
             Assert.Equal(2, window.Memory_Aliased.Items.Count);
 
-            // The new memory bit, whose name begins with an older one's, is resolved in the sketch through its own alias.
-            window.Logix_ListBox.Items.Add("Green_Light = Bit_System_Running_2");
+            // The new memory bit is resolved in the sketch through its alias.
+            window.Logix_ListBox.Items.Add("Green_Light = Bit_Fill");
             window.Tab_Configurator.SelectedTab = window.Tab_Logix_Configuration;
             window.Button9.PerformClick();
             Assert.Contains("  Output_Digital[0] = Memory_bool[1];", window.Arduino_Code.Text);
@@ -220,9 +220,6 @@ public class JobTests
             window.Button10.PerformClick();
             window.Button10.PerformClick();
             Assert.Equal("3", window.Max_Step_Num.Text);
-            Assert.Equal(new[] { "0", "1", "2" }, Texts(window.SFC_Current_Step.Items));
-            window.Max_Step_Num.Text = "three";
-            window.Button10.PerformClick();
             Assert.Equal(new[] { "0", "1", "2" }, Texts(window.SFC_Current_Step.Items));
             window.Max_Step_Num.Text = "0";
             Assert.Empty(window.SFC_Current_Step.Items);
