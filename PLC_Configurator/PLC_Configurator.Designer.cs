@@ -4,7 +4,6 @@ using System.Windows.Forms;
 
 namespace ArduinoPLCConfiguator
 {
-    [global::Microsoft.VisualBasic.CompilerServices.DesignerGenerated()]
     public class PLC_Configurator : System.Windows.Forms.Form
     {
         private int Analog_Input_Positions;
@@ -18,7 +17,7 @@ namespace ArduinoPLCConfiguator
         }
 
         #region Form1_Load
-        private void Form1_Load(object sender, System.EventArgs e)
+        private void Form1_Load(object sender, EventArgs e)
         {
             BackColor = System.Drawing.Color.FromArgb(23, 161, 165);
             StatusStrip.BackColor = System.Drawing.Color.FromArgb(0, 100, 104);
@@ -104,19 +103,19 @@ namespace ArduinoPLCConfiguator
         #endregion
 
         #region Update Pins
-        private void Analog_Input_Pins_TextChanged(System.Object sender, System.EventArgs e)
+        private void Analog_Input_Pins_TextChanged(object sender, EventArgs e)
         {
             UpdatePins();
         }
-        private void Digital_Input_Pins_TextChanged(System.Object sender, System.EventArgs e)
+        private void Digital_Input_Pins_TextChanged(object sender, EventArgs e)
         {
             UpdatePins();
         }
-        private void Digital_Output_Pins_TextChanged(System.Object sender, System.EventArgs e)
+        private void Digital_Output_Pins_TextChanged(object sender, EventArgs e)
         {
             UpdatePins();
         }
-        private void Analog_Output_Pins_TextChanged(System.Object sender, System.EventArgs e)
+        private void Analog_Output_Pins_TextChanged(object sender, EventArgs e)
         {
             UpdatePins();
         }
@@ -124,10 +123,8 @@ namespace ArduinoPLCConfiguator
         {
             string[] Analog_Input = Analog_Input_Pins.Text.Split(' ');
             string[] Digital_Output = Digital_Output_Pins.Text.Split(' ');
-            var Analog_Inputs_Pos = Analog_Input.GetLength(0).ToString();
-            var Digital_Output_Pos = Digital_Output.GetLength(0).ToString();
-            Analog_Input_Positions = Convert.ToInt32(Analog_Inputs_Pos);
-            Digital_Output_Positions = Convert.ToInt32(Digital_Output_Pos);
+            Analog_Input_Positions = Analog_Input.Length;
+            Digital_Output_Positions = Digital_Output.Length;
 
             string Input_Pins = "";
             string Output_Pins = "";
@@ -143,10 +140,10 @@ namespace ArduinoPLCConfiguator
             Output_Pins = Output_Pins.Remove(Output_Pins.Length - 2);
             //Output Assembly------------------------------------------------------------------
             Logix_Mid_Top.Text = "//Config of Arduino PLC Pins   ----------------------------------------------------------------------------\r\n\r\n" +
-                                "const int Input_MAX = " + Analog_Inputs_Pos + ";\r\n" +
+                                "const int Input_MAX = " + Analog_Input_Positions + ";\r\n" +
                                 "byte Input_Analog_Pins[Input_MAX] = {" + Input_Pins + "};\r\n\r\n" +
 
-                                "const int Output_MAX = " + Digital_Output_Pos + ";\r\n" +
+                                "const int Output_MAX = " + Digital_Output_Positions + ";\r\n" +
                                 "int Output_Digital_Pins[Output_MAX] = {" + Output_Pins + "};\r\n\r\n" +
 
                                 "//---------------------------------------------------------------------------------------------------------\r\n\r\n" +
@@ -171,10 +168,10 @@ namespace ArduinoPLCConfiguator
         #endregion
 
         #region Update Logix Tab
-        private void ConditionNumComboBox_SelectedIndexChanged(System.Object sender, System.EventArgs e)
+        private void ConditionNumComboBox_SelectedIndexChanged(object sender, EventArgs e)
         {
             var text = ConditionNum.Text;
-            if (text == Convert.ToString(1))
+            if (text == "1")
             {
                 Condition1.Visible = true;
                 Condition2.Visible = false;
@@ -187,7 +184,7 @@ namespace ArduinoPLCConfiguator
                 Operation4.Visible = false;
                 Operation5.Visible = false;
             }
-            else if (text == Convert.ToString(2))
+            else if (text == "2")
             {
                 Condition1.Visible = true;
                 Condition2.Visible = true;
@@ -200,7 +197,7 @@ namespace ArduinoPLCConfiguator
                 Operation4.Visible = false;
                 Operation5.Visible = false;
             }
-            else if (text == Convert.ToString(3))
+            else if (text == "3")
             {
                 Condition1.Visible = true;
                 Condition2.Visible = true;
@@ -213,7 +210,7 @@ namespace ArduinoPLCConfiguator
                 Operation4.Visible = false;
                 Operation5.Visible = false;
             }
-            else if (text == Convert.ToString(4))
+            else if (text == "4")
             {
                 Condition1.Visible = true;
                 Condition2.Visible = true;
@@ -226,7 +223,7 @@ namespace ArduinoPLCConfiguator
                 Operation4.Visible = true;
                 Operation5.Visible = false;
             }
-            else if (text == Convert.ToString(5))
+            else if (text == "5")
             {
                 Condition1.Visible = true;
                 Condition2.Visible = true;
@@ -240,13 +237,13 @@ namespace ArduinoPLCConfiguator
                 Operation5.Visible = true;
             }
         }
-        private void Button3_Click(System.Object sender, System.EventArgs e)
+        private void Button3_Click(object sender, EventArgs e)
         {
             Input_Names.Items.Add(IOName.Text);
             Input_Name_Aliase.Items.Add(IOName.Text);
             Update_LogixConditionList();
         }
-        private void Button4_Click(System.Object sender, System.EventArgs e)
+        private void Button4_Click(object sender, EventArgs e)
         {
             var selected = Input_Names.SelectedItem;
             Input_Names.Items.Remove(selected);
@@ -269,13 +266,13 @@ namespace ArduinoPLCConfiguator
             Update_LogixConditionList();
         }
 
-        private void Button6_Click(System.Object sender, System.EventArgs e)
+        private void Button6_Click(object sender, EventArgs e)
         {
             Output_Names.Items.Add(IOName.Text);
             Output_Name_Aliase.Items.Add(IOName.Text);
             Update_LogixConditionList();
         }
-        private void Button5_Click(System.Object sender, System.EventArgs e)
+        private void Button5_Click(object sender, EventArgs e)
         {
             var selected = Output_Names.SelectedItem;
             Output_Names.Items.Remove(selected);
@@ -292,19 +289,18 @@ namespace ArduinoPLCConfiguator
 
         private void Arduino_Aliases_SelectedIndexChanged(object sender, EventArgs e)
         {
-            var index = Arduino_Aliases.SelectedIndex.ToString();
-            if (index == "0")
+            int index = Arduino_Aliases.SelectedIndex;
+            if (index == 0)
             {
                 Data_Location.Items.Clear();
-                int x = 0;
-                for (x = 0; x <= Analog_Input_Positions - 1; x++) Data_Location.Items.Add(x);
+                for (int x = 0; x <= Analog_Input_Positions - 1; x++) Data_Location.Items.Add(x);
             }
-            else if (index == "1")
+            else if (index == 1)
             {
                 Data_Location.Items.Clear();
                 for (int x = 0; x <= 15; x++) Data_Location.Items.Add(x);
             }
-            else if (index == "2")
+            else if (index == 2)
             {
                 Data_Location.Items.Clear();
                 for (int x = 0; x <= Digital_Output_Positions - 1; x++) Data_Location.Items.Add(x);
@@ -315,16 +311,16 @@ namespace ArduinoPLCConfiguator
         {
             if (Data_Location.Text != "")
             {
-                var index = Aliase_TabControl.SelectedIndex.ToString();
-                if (index == "0")
+                int index = Aliase_TabControl.SelectedIndex;
+                if (index == 0)
                 {
                     Input_Aliased.Items.Add(Input_Name_Aliase.Text + " = " + Arduino_Aliases.Text + "[" + Data_Location.Text + "]");
                 }
-                else if (index == "1")
+                else if (index == 1)
                 {
                     Memory_Aliased.Items.Add(Memory_Name_Aliase.Text + " = " + Arduino_Aliases.Text + "[" + Data_Location.Text + "]");
                 }
-                else if (index == "2")
+                else if (index == 2)
                 {
                     Output_Aliased.Items.Add(Output_Name_Aliase.Text + " = " + Arduino_Aliases.Text + "[" + Data_Location.Text + "]");
                 }
@@ -336,15 +332,15 @@ namespace ArduinoPLCConfiguator
         private void Button19_Click(object sender, EventArgs e)
         {
             int index = Aliase_TabControl.SelectedIndex;
-            if (index == Convert.ToInt32("0"))
+            if (index == 0)
             {
                 Input_Aliased.Items.Remove(Input_Aliased.SelectedItem);
             }
-            else if (index == Convert.ToInt32("1"))
+            else if (index == 1)
             {
                 Memory_Aliased.Items.Remove(Memory_Aliased.SelectedItem);
             }
-            else if (index == Convert.ToInt32("2"))
+            else if (index == 2)
             {
                 Output_Aliased.Items.Remove(Output_Aliased.SelectedItem);
             }
@@ -353,14 +349,14 @@ namespace ArduinoPLCConfiguator
         private void Update_LogixConditionList()
         {
             ResetLogixChoices();
-            object[] obj = new object[(Input_Names.Items.Count - 1) + 1];
+            object[] obj = new object[Input_Names.Items.Count];
             Input_Names.Items.CopyTo(obj, 0);
             Condition1.Items.AddRange(obj);
             Condition2.Items.AddRange(obj);
             Condition3.Items.AddRange(obj);
             Condition4.Items.AddRange(obj);
             Condition5.Items.AddRange(obj);
-            Object[] objO = new object[(Output_Names.Items.Count - 1) + 1];
+            object[] objO = new object[Output_Names.Items.Count];
             Output_Names.Items.CopyTo(objO, 0);
             SetBitTo.Items.AddRange(objO);
             Condition1.Items.AddRange(objO);
@@ -368,7 +364,7 @@ namespace ArduinoPLCConfiguator
             Condition3.Items.AddRange(objO);
             Condition4.Items.AddRange(objO);
             Condition5.Items.AddRange(objO);
-            Object[] objM = new object[(Memory_Names.Items.Count - 1) + 1];
+            object[] objM = new object[Memory_Names.Items.Count];
             Memory_Names.Items.CopyTo(objM, 0);
             SetBitTo.Items.AddRange(objM);
             Condition1.Items.AddRange(objM);
@@ -416,42 +412,42 @@ namespace ArduinoPLCConfiguator
                 {
                     case "OTE":
                         var text = ConditionNum.Text;
-                        if (text == Convert.ToString(1)) Logix_ListBox.Items.Add(SetBitTo.Text + " = " + Operation1.Text + " " + Condition1.Text);
-                        else if (text == Convert.ToString(2)) Logix_ListBox.Items.Add(SetBitTo.Text + " = " + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text);
-                        else if (text == Convert.ToString(3)) Logix_ListBox.Items.Add(SetBitTo.Text + " = " + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text +
+                        if (text == "1") Logix_ListBox.Items.Add(SetBitTo.Text + " = " + Operation1.Text + " " + Condition1.Text);
+                        else if (text == "2") Logix_ListBox.Items.Add(SetBitTo.Text + " = " + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text);
+                        else if (text == "3") Logix_ListBox.Items.Add(SetBitTo.Text + " = " + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text +
                                                                 " " + Operation3.Text + " " + Condition3.Text);
-                        else if (text == Convert.ToString(4)) Logix_ListBox.Items.Add(SetBitTo.Text + " = " + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text +
+                        else if (text == "4") Logix_ListBox.Items.Add(SetBitTo.Text + " = " + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text +
                                                                 " " + Operation3.Text + " " + Condition3.Text + " " + Operation4.Text + " " + Condition4.Text);
-                        else if (text == Convert.ToString(5)) Logix_ListBox.Items.Add(SetBitTo.Text + " = " + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text +
+                        else if (text == "5") Logix_ListBox.Items.Add(SetBitTo.Text + " = " + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text +
                                                                 " " + Operation3.Text + " " + Condition3.Text + " " + Operation4.Text + " " + Condition4.Text + " " + Operation5.Text + " " + Condition5.Text);
                         break;
                     case "Latch":
                         var textdoo = ConditionNum.Text;
-                        if (textdoo == Convert.ToString(1)) Logix_ListBox.Items.Add("if (" + Operation1.Text + " " + Condition1.Text + ") " + SetBitTo.Text + " = true");
-                        else if (textdoo == Convert.ToString(2)) Logix_ListBox.Items.Add("if (" + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text + ") " + SetBitTo.Text + " = true");
-                        else if (textdoo == Convert.ToString(3)) Logix_ListBox.Items.Add("if (" + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text + " " + Operation3.Text + " " + Condition3.Text +
+                        if (textdoo == "1") Logix_ListBox.Items.Add("if (" + Operation1.Text + " " + Condition1.Text + ") " + SetBitTo.Text + " = true");
+                        else if (textdoo == "2") Logix_ListBox.Items.Add("if (" + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text + ") " + SetBitTo.Text + " = true");
+                        else if (textdoo == "3") Logix_ListBox.Items.Add("if (" + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text + " " + Operation3.Text + " " + Condition3.Text +
                                                                  ") " + SetBitTo.Text + " = true");
-                        else if (textdoo == Convert.ToString(4)) Logix_ListBox.Items.Add("if (" + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text + " " + Operation3.Text + " " + Condition3.Text + " " +
+                        else if (textdoo == "4") Logix_ListBox.Items.Add("if (" + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text + " " + Operation3.Text + " " + Condition3.Text + " " +
                                                                  Operation4.Text + " " + Condition4.Text + ") " + SetBitTo.Text + " = true");
-                        else if (textdoo == Convert.ToString(5)) Logix_ListBox.Items.Add("if (" + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text + " " + Operation3.Text + " " + Condition3.Text + " " +
+                        else if (textdoo == "5") Logix_ListBox.Items.Add("if (" + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text + " " + Operation3.Text + " " + Condition3.Text + " " +
                                                                  Operation4.Text + " " + Condition4.Text + " " + Operation5.Text + " " + Condition5.Text + ") " + SetBitTo.Text + " = true");
                         break;
                     case "Unlatch":
                         var textbar = ConditionNum.Text;
-                        if (textbar == Convert.ToString(1)) Logix_ListBox.Items.Add("if (" + Operation1.Text + " " + Condition1.Text + ") " + SetBitTo.Text + " = false");
-                        else if (textbar == Convert.ToString(2)) Logix_ListBox.Items.Add("if (" + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text + ") " + SetBitTo.Text + " = false");
-                        else if (textbar == Convert.ToString(3)) Logix_ListBox.Items.Add("if (" + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text + " " + Operation3.Text + " " + Condition3.Text +
+                        if (textbar == "1") Logix_ListBox.Items.Add("if (" + Operation1.Text + " " + Condition1.Text + ") " + SetBitTo.Text + " = false");
+                        else if (textbar == "2") Logix_ListBox.Items.Add("if (" + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text + ") " + SetBitTo.Text + " = false");
+                        else if (textbar == "3") Logix_ListBox.Items.Add("if (" + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text + " " + Operation3.Text + " " + Condition3.Text +
                                                                  ") " + SetBitTo.Text + " = false");
-                        else if (textbar == Convert.ToString(4)) Logix_ListBox.Items.Add("if (" + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text + " " + Operation3.Text + " " + Condition3.Text + " " +
+                        else if (textbar == "4") Logix_ListBox.Items.Add("if (" + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text + " " + Operation3.Text + " " + Condition3.Text + " " +
                                                                  Operation4.Text + " " + Condition4.Text + ") " + SetBitTo.Text + " = false");
-                        else if (textbar == Convert.ToString(5)) Logix_ListBox.Items.Add("if (" + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text + " " + Operation3.Text + " " + Condition3.Text + " " +
+                        else if (textbar == "5") Logix_ListBox.Items.Add("if (" + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text + " " + Operation3.Text + " " + Condition3.Text + " " +
                                                                  Operation4.Text + " " + Condition4.Text + " " + Operation5.Text + " " + Condition5.Text + ") " + SetBitTo.Text + " = false");
                         break;
                 }
             }
         }
 
-        private void Button2_Click(System.Object sender, System.EventArgs e)
+        private void Button2_Click(object sender, EventArgs e)
         {
             Logix_ListBox.Items.Remove(Logix_ListBox.SelectedItem);
         }
@@ -1044,9 +1040,9 @@ namespace ArduinoPLCConfiguator
         {
             try
             {
-                if ((disposing))
+                if (disposing)
                 {
-                    if ((components != null))
+                    if (components != null)
                     {
                         components.Dispose();
                     }
