@@ -11,13 +11,13 @@ namespace ArduinoPLCConfiguator
 
         public PLC_Configurator()
         {
-            Load += new EventHandler(Form1_Load);
-            Resize += new EventHandler(Form1_Resize);
+            Load += new EventHandler(PLC_Configurator_Load);
+            Resize += new EventHandler(PLC_Configurator_Resize);
             InitializeComponent();
         }
 
-        #region Form1_Load
-        private void Form1_Load(object sender, EventArgs e)
+        #region PLC_Configurator_Load
+        private void PLC_Configurator_Load(object sender, EventArgs e)
         {
             BackColor = System.Drawing.Color.FromArgb(23, 161, 165);
             StatusStrip.BackColor = System.Drawing.Color.FromArgb(0, 100, 104);
@@ -349,29 +349,29 @@ namespace ArduinoPLCConfiguator
         private void Update_LogixConditionList()
         {
             ResetLogixChoices();
-            object[] obj = new object[Input_Names.Items.Count];
-            Input_Names.Items.CopyTo(obj, 0);
-            Condition1.Items.AddRange(obj);
-            Condition2.Items.AddRange(obj);
-            Condition3.Items.AddRange(obj);
-            Condition4.Items.AddRange(obj);
-            Condition5.Items.AddRange(obj);
-            object[] objO = new object[Output_Names.Items.Count];
-            Output_Names.Items.CopyTo(objO, 0);
-            SetBitTo.Items.AddRange(objO);
-            Condition1.Items.AddRange(objO);
-            Condition2.Items.AddRange(objO);
-            Condition3.Items.AddRange(objO);
-            Condition4.Items.AddRange(objO);
-            Condition5.Items.AddRange(objO);
-            object[] objM = new object[Memory_Names.Items.Count];
-            Memory_Names.Items.CopyTo(objM, 0);
-            SetBitTo.Items.AddRange(objM);
-            Condition1.Items.AddRange(objM);
-            Condition2.Items.AddRange(objM);
-            Condition3.Items.AddRange(objM);
-            Condition4.Items.AddRange(objM);
-            Condition5.Items.AddRange(objM);
+            object[] inputTags = new object[Input_Names.Items.Count];
+            Input_Names.Items.CopyTo(inputTags, 0);
+            Condition1.Items.AddRange(inputTags);
+            Condition2.Items.AddRange(inputTags);
+            Condition3.Items.AddRange(inputTags);
+            Condition4.Items.AddRange(inputTags);
+            Condition5.Items.AddRange(inputTags);
+            object[] outputTags = new object[Output_Names.Items.Count];
+            Output_Names.Items.CopyTo(outputTags, 0);
+            SetBitTo.Items.AddRange(outputTags);
+            Condition1.Items.AddRange(outputTags);
+            Condition2.Items.AddRange(outputTags);
+            Condition3.Items.AddRange(outputTags);
+            Condition4.Items.AddRange(outputTags);
+            Condition5.Items.AddRange(outputTags);
+            object[] memoryTags = new object[Memory_Names.Items.Count];
+            Memory_Names.Items.CopyTo(memoryTags, 0);
+            SetBitTo.Items.AddRange(memoryTags);
+            Condition1.Items.AddRange(memoryTags);
+            Condition2.Items.AddRange(memoryTags);
+            Condition3.Items.AddRange(memoryTags);
+            Condition4.Items.AddRange(memoryTags);
+            Condition5.Items.AddRange(memoryTags);
         }
 
         private void Button10_Click_1(object sender, EventArgs e)
@@ -385,12 +385,12 @@ namespace ArduinoPLCConfiguator
 
         private void Max_Step_Num_TextChanged(object sender, EventArgs e)
         {
-            if (int.TryParse(Max_Step_Num.Text, out int index))
+            if (int.TryParse(Max_Step_Num.Text, out int steps))
             {
                 SFC_Current_Step.Items.Clear();
-                if (index > 0)
+                if (steps > 0)
                 {
-                    for (int i = 0; i <= index - 1; i++) SFC_Current_Step.Items.Add(i.ToString());
+                    for (int i = 0; i <= steps - 1; i++) SFC_Current_Step.Items.Add(i.ToString());
                 }
             }
         }
@@ -411,36 +411,36 @@ namespace ArduinoPLCConfiguator
                 switch (Case_Type.Text)
                 {
                     case "OTE":
-                        var text = ConditionNum.Text;
-                        if (text == "1") Logix_ListBox.Items.Add(SetBitTo.Text + " = " + Operation1.Text + " " + Condition1.Text);
-                        else if (text == "2") Logix_ListBox.Items.Add(SetBitTo.Text + " = " + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text);
-                        else if (text == "3") Logix_ListBox.Items.Add(SetBitTo.Text + " = " + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text +
+                        var oteCount = ConditionNum.Text;
+                        if (oteCount == "1") Logix_ListBox.Items.Add(SetBitTo.Text + " = " + Operation1.Text + " " + Condition1.Text);
+                        else if (oteCount == "2") Logix_ListBox.Items.Add(SetBitTo.Text + " = " + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text);
+                        else if (oteCount == "3") Logix_ListBox.Items.Add(SetBitTo.Text + " = " + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text +
                                                                 " " + Operation3.Text + " " + Condition3.Text);
-                        else if (text == "4") Logix_ListBox.Items.Add(SetBitTo.Text + " = " + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text +
+                        else if (oteCount == "4") Logix_ListBox.Items.Add(SetBitTo.Text + " = " + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text +
                                                                 " " + Operation3.Text + " " + Condition3.Text + " " + Operation4.Text + " " + Condition4.Text);
-                        else if (text == "5") Logix_ListBox.Items.Add(SetBitTo.Text + " = " + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text +
+                        else if (oteCount == "5") Logix_ListBox.Items.Add(SetBitTo.Text + " = " + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text +
                                                                 " " + Operation3.Text + " " + Condition3.Text + " " + Operation4.Text + " " + Condition4.Text + " " + Operation5.Text + " " + Condition5.Text);
                         break;
                     case "Latch":
-                        var textdoo = ConditionNum.Text;
-                        if (textdoo == "1") Logix_ListBox.Items.Add("if (" + Operation1.Text + " " + Condition1.Text + ") " + SetBitTo.Text + " = true");
-                        else if (textdoo == "2") Logix_ListBox.Items.Add("if (" + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text + ") " + SetBitTo.Text + " = true");
-                        else if (textdoo == "3") Logix_ListBox.Items.Add("if (" + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text + " " + Operation3.Text + " " + Condition3.Text +
+                        var latchCount = ConditionNum.Text;
+                        if (latchCount == "1") Logix_ListBox.Items.Add("if (" + Operation1.Text + " " + Condition1.Text + ") " + SetBitTo.Text + " = true");
+                        else if (latchCount == "2") Logix_ListBox.Items.Add("if (" + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text + ") " + SetBitTo.Text + " = true");
+                        else if (latchCount == "3") Logix_ListBox.Items.Add("if (" + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text + " " + Operation3.Text + " " + Condition3.Text +
                                                                  ") " + SetBitTo.Text + " = true");
-                        else if (textdoo == "4") Logix_ListBox.Items.Add("if (" + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text + " " + Operation3.Text + " " + Condition3.Text + " " +
+                        else if (latchCount == "4") Logix_ListBox.Items.Add("if (" + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text + " " + Operation3.Text + " " + Condition3.Text + " " +
                                                                  Operation4.Text + " " + Condition4.Text + ") " + SetBitTo.Text + " = true");
-                        else if (textdoo == "5") Logix_ListBox.Items.Add("if (" + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text + " " + Operation3.Text + " " + Condition3.Text + " " +
+                        else if (latchCount == "5") Logix_ListBox.Items.Add("if (" + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text + " " + Operation3.Text + " " + Condition3.Text + " " +
                                                                  Operation4.Text + " " + Condition4.Text + " " + Operation5.Text + " " + Condition5.Text + ") " + SetBitTo.Text + " = true");
                         break;
                     case "Unlatch":
-                        var textbar = ConditionNum.Text;
-                        if (textbar == "1") Logix_ListBox.Items.Add("if (" + Operation1.Text + " " + Condition1.Text + ") " + SetBitTo.Text + " = false");
-                        else if (textbar == "2") Logix_ListBox.Items.Add("if (" + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text + ") " + SetBitTo.Text + " = false");
-                        else if (textbar == "3") Logix_ListBox.Items.Add("if (" + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text + " " + Operation3.Text + " " + Condition3.Text +
+                        var unlatchCount = ConditionNum.Text;
+                        if (unlatchCount == "1") Logix_ListBox.Items.Add("if (" + Operation1.Text + " " + Condition1.Text + ") " + SetBitTo.Text + " = false");
+                        else if (unlatchCount == "2") Logix_ListBox.Items.Add("if (" + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text + ") " + SetBitTo.Text + " = false");
+                        else if (unlatchCount == "3") Logix_ListBox.Items.Add("if (" + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text + " " + Operation3.Text + " " + Condition3.Text +
                                                                  ") " + SetBitTo.Text + " = false");
-                        else if (textbar == "4") Logix_ListBox.Items.Add("if (" + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text + " " + Operation3.Text + " " + Condition3.Text + " " +
+                        else if (unlatchCount == "4") Logix_ListBox.Items.Add("if (" + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text + " " + Operation3.Text + " " + Condition3.Text + " " +
                                                                  Operation4.Text + " " + Condition4.Text + ") " + SetBitTo.Text + " = false");
-                        else if (textbar == "5") Logix_ListBox.Items.Add("if (" + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text + " " + Operation3.Text + " " + Condition3.Text + " " +
+                        else if (unlatchCount == "5") Logix_ListBox.Items.Add("if (" + Operation1.Text + " " + Condition1.Text + " " + Operation2.Text + " " + Condition2.Text + " " + Operation3.Text + " " + Condition3.Text + " " +
                                                                  Operation4.Text + " " + Condition4.Text + " " + Operation5.Text + " " + Condition5.Text + ") " + SetBitTo.Text + " = false");
                         break;
                 }
@@ -541,12 +541,12 @@ namespace ArduinoPLCConfiguator
             OpenFileDialog1.ShowDialog();
             if (OpenFileDialog1.FileName != "")
             {
-                var sw = My.MyProject.Computer.FileSystem.OpenTextFileReader(OpenFileDialog1.FileName);
-                Analog_Input_Pins.Text = sw.ReadLine();
-                Digital_Input_Pins.Text = sw.ReadLine();
-                Digital_Output_Pins.Text = sw.ReadLine();
-                Analog_Output_Pins.Text = sw.ReadLine();
-                sw.Close();
+                var sr = My.MyProject.Computer.FileSystem.OpenTextFileReader(OpenFileDialog1.FileName);
+                Analog_Input_Pins.Text = sr.ReadLine();
+                Digital_Input_Pins.Text = sr.ReadLine();
+                Digital_Output_Pins.Text = sr.ReadLine();
+                Analog_Output_Pins.Text = sr.ReadLine();
+                sr.Close();
             }
         }
         private void TagsToolStripMenuItem1_Click(object sender, EventArgs e)
@@ -571,7 +571,7 @@ namespace ArduinoPLCConfiguator
 
         private void TagsToolStripMenuItem_Click(object sender, EventArgs e)
         {
-            int loop = 0;
+            int section = 0;
             OpenFileDialog OpenFileDialog1 = new OpenFileDialog
             {
                 Filter = "Tag File|*.TAG|All Files|*.*",
@@ -583,12 +583,12 @@ namespace ArduinoPLCConfiguator
                 String[] Lines = System.IO.File.ReadAllLines(OpenFileDialog1.FileName);
                 foreach (string Line in Lines)
                 {
-                    switch (loop)
+                    switch (section)
                     {
                         case 0:
                             if (Line == "Memory Tags")
                             {
-                                loop = loop + 1;
+                                section = section + 1;
                             }
                             else
                             {
@@ -599,7 +599,7 @@ namespace ArduinoPLCConfiguator
                         case 1:
                             if (Line == "Output Tags")
                             {
-                                loop = loop + 1;
+                                section = section + 1;
                             }
                             else
                             {
@@ -610,7 +610,7 @@ namespace ArduinoPLCConfiguator
                         case 2:
                             if (Line == "")
                             {
-                                loop = loop + 1;
+                                section = section + 1;
                             }
                             else
                             {
@@ -646,7 +646,7 @@ namespace ArduinoPLCConfiguator
 
         private void AliasingToolStripMenuItem_Click(object sender, EventArgs e)
         {
-            int loop = 0;
+            int section = 0;
             OpenFileDialog OpenFileDialog1 = new OpenFileDialog
             {
                 Filter = "Alias File|*.ALS|All Files|*.*",
@@ -658,12 +658,12 @@ namespace ArduinoPLCConfiguator
                 String[] Lines = System.IO.File.ReadAllLines(OpenFileDialog1.FileName);
                 foreach (string Line in Lines)
                 {
-                    switch (loop)
+                    switch (section)
                     {
                         case 0:
                             if (Line == "Memory Alias")
                             {
-                                loop = loop + 1;
+                                section = section + 1;
                             }
                             else
                             {
@@ -673,7 +673,7 @@ namespace ArduinoPLCConfiguator
                         case 1:
                             if (Line == "Output Alias")
                             {
-                                loop = loop + 1;
+                                section = section + 1;
                             }
                             else
                             {
@@ -683,7 +683,7 @@ namespace ArduinoPLCConfiguator
                         case 2:
                             if (Line == "")
                             {
-                                loop = loop + 1;
+                                section = section + 1;
                             }
                             else
                             {
@@ -771,30 +771,30 @@ namespace ArduinoPLCConfiguator
                 Title = "Open a Project File"
             };
             OpenFileDialog1.ShowDialog();
-            int loop = 0;
+            int section = 0;
             if (OpenFileDialog1.FileName != "")
             {
                 String[] Lines = System.IO.File.ReadAllLines(OpenFileDialog1.FileName);
                 foreach (string Line in Lines)
                 {
-                    switch (loop)
+                    switch (section)
                     {
                         case 0:
                             Analog_Input_Pins.Text = Line;
-                            loop = loop + 1;
+                            section = section + 1;
                             break;
                         case 1:
                             Digital_Input_Pins.Text = Line;
-                            loop = loop + 1;
+                            section = section + 1;
                             break;
                         case 2:
                             Digital_Output_Pins.Text = Line;
-                            loop = loop + 1;
+                            section = section + 1;
                             break;
                         case 3:
                             if (Line == "Input Tags")
                             {
-                                loop = loop + 1;
+                                section = section + 1;
                             }
                             else
                             {
@@ -804,7 +804,7 @@ namespace ArduinoPLCConfiguator
                         case 4:
                             if (Line == "Memory Tags")
                             {
-                                loop = loop + 1;
+                                section = section + 1;
                             }
                             else
                             {
@@ -815,7 +815,7 @@ namespace ArduinoPLCConfiguator
                         case 5:
                             if (Line == "Output Tags")
                             {
-                                loop = loop + 1;
+                                section = section + 1;
                             }
                             else
                             {
@@ -826,7 +826,7 @@ namespace ArduinoPLCConfiguator
                         case 6:
                             if (Line == "Input Alias")
                             {
-                                loop = loop + 1;
+                                section = section + 1;
                             }
                             else
                             {
@@ -837,7 +837,7 @@ namespace ArduinoPLCConfiguator
                         case 7:
                             if (Line == "Memory Alias")
                             {
-                                loop = loop + 1;
+                                section = section + 1;
                             }
                             else
                             {
@@ -847,7 +847,7 @@ namespace ArduinoPLCConfiguator
                         case 8:
                             if (Line == "Output Alias")
                             {
-                                loop = loop + 1;
+                                section = section + 1;
                             }
                             else
                             {
@@ -857,7 +857,7 @@ namespace ArduinoPLCConfiguator
                         case 9:
                             if (Line == "Ladder Logix")
                             {
-                                loop = loop + 1;
+                                section = section + 1;
                             }
                             else
                             {
@@ -867,7 +867,7 @@ namespace ArduinoPLCConfiguator
                         case 10:
                             if (Line == "")
                             {
-                                loop = loop + 1;
+                                section = section + 1;
                             }
                             else
                             {
@@ -932,7 +932,7 @@ namespace ArduinoPLCConfiguator
             Close();
         }
 
-        private void Form1_Resize(object sender, EventArgs e)
+        private void PLC_Configurator_Resize(object sender, EventArgs e)
         {
             MinimumSize = new System.Drawing.Size(650, 500);
             int formWidth = Size.Width;
@@ -1029,7 +1029,7 @@ namespace ArduinoPLCConfiguator
             CopytoClipboard.Size = new System.Drawing.Size(tabConfiguratorInner, 20);
         }
 
-        private void Button10_Click(object sender, EventArgs e)
+        private void CopytoClipboard_Click(object sender, EventArgs e)
         {
             My.MyProject.Computer.Clipboard.SetText(Arduino_Code.Text);
         }
@@ -2530,19 +2530,7 @@ namespace ArduinoPLCConfiguator
         internal virtual System.Windows.Forms.TabControl Aliase_TabControl { get; set; }
         internal virtual System.Windows.Forms.TabPage Input_Aliase_Tab { get; set; }
 
-        private System.Windows.Forms.TabPage _Memory_Aliase_Tab;
-        private System.Windows.Forms.TabPage Memory_Aliase_Tab
-        {
-            get
-            {
-                return _Memory_Aliase_Tab;
-            }
-
-            set
-            {
-                _Memory_Aliase_Tab = value;
-            }
-        }
+        private System.Windows.Forms.TabPage Memory_Aliase_Tab { get; set; }
 
         internal virtual System.Windows.Forms.TabPage Output_Aliase_Tab { get; set; }
 
@@ -2963,9 +2951,9 @@ namespace ArduinoPLCConfiguator
 
             set
             {
-                if (_CopytoClipboard != null) _CopytoClipboard.Click -= Button10_Click;
+                if (_CopytoClipboard != null) _CopytoClipboard.Click -= CopytoClipboard_Click;
                 _CopytoClipboard = value;
-                if (_CopytoClipboard != null) _CopytoClipboard.Click += Button10_Click;
+                if (_CopytoClipboard != null) _CopytoClipboard.Click += CopytoClipboard_Click;
             }
         }
 
