@@ -2,11 +2,11 @@ Namespace ArduinoPLCConfiguator
 Public Class Form1
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' Offers slots 0 through 16, which is 17 entries.
-        For i As Integer = 0 To 16 Step 1
+        For i As Integer = 0 To 16
             Data_Location.Items.Add(i.ToString())
         Next
-        For i1 As Integer = 1 To 4 Step 1
-            ConditionNum.Items.Add(i1.ToString())
+        For i As Integer = 1 To 4
+            ConditionNum.Items.Add(i.ToString())
         Next
         ' The first term gets only an optional NOT because there is nothing before it to AND with.
         Operation1.Items.Add("")
@@ -42,10 +42,10 @@ Public Class Form1
 
         ' The pin boxes and template boxes are not cleared, so a new project keeps the board
         ' setup.
-        Reset()
+        ResetLogixChoices()
     End Sub
 
-    Private Sub Reset()
+    Private Sub ResetLogixChoices()
         Condition1.Items.Clear()
         Condition2.Items.Clear()
         Condition3.Items.Clear()
@@ -171,20 +171,20 @@ Public Class Form1
     End Sub
 
     Private Sub Button20_Click(sender As Object, e As EventArgs) Handles Button20.Click
-        If Data_Location.Text Is "" Then
+        If Data_Location.Text = "" Then
             Exit Sub
         End If
 
         ' Tab 0, 1 and 2 of the alias tabs pick the input, memory or output list. The entry text
         ' must keep the " = " separator, because UpdateOutput splits on it.
-        Select Case Aliase_TabControl.SelectedIndex.ToString()
-            Case "0"
+        Select Case Aliase_TabControl.SelectedIndex
+            Case 0
                 'input
                 Input_Aliased.Items.Add(Input_Name_Aliase.Text & " = " & Arduino_Aliases.Text & "[" & Data_Location.Text & "]")
-            Case "1"
+            Case 1
                 'Memory
                 Memory_Aliased.Items.Add(Memory_Name_Aliase.Text & " = " & Arduino_Aliases.Text & "[" & Data_Location.Text & "]")
-            Case "2"
+            Case 2
                 'Output
                 Output_Aliased.Items.Add(Output_Name_Aliase.Text & " = " & Arduino_Aliases.Text & "[" & Data_Location.Text & "]")
         End Select
@@ -198,13 +198,13 @@ Public Class Form1
 
     Private Sub Button19_Click(sender As Object, e As EventArgs) Handles Button19.Click
         Select Case Aliase_TabControl.SelectedIndex
-            Case "0"
+            Case 0
                 'input
                 Input_Aliased.Items.Remove(Input_Aliased.SelectedItem)
-            Case "1"
+            Case 1
                 'Memory
                 Memory_Aliased.Items.Remove(Memory_Aliased.SelectedItem)
-            Case "2"
+            Case 2
                 'Output
                 Output_Aliased.Items.Remove(Output_Aliased.SelectedItem)
         End Select
@@ -213,32 +213,32 @@ Public Class Form1
     Private Sub Update_LogixConditionList()
         ' The pickers are emptied first; otherwise every refresh would append the tags again as
         ' duplicates.
-        Reset()
+        ResetLogixChoices()
 
         ' With no items the bound is -1, which gives an empty array, so AddRange adds nothing.
-        Dim Options(Input_Names.Items.Count - 1) As Object
-        Input_Names.Items.CopyTo(Options, 0)
-        Condition1.Items.AddRange(Options)
-        Condition2.Items.AddRange(Options)
-        Condition3.Items.AddRange(Options)
-        Condition4.Items.AddRange(Options)
+        Dim InputTags(Input_Names.Items.Count - 1) As Object
+        Input_Names.Items.CopyTo(InputTags, 0)
+        Condition1.Items.AddRange(InputTags)
+        Condition2.Items.AddRange(InputTags)
+        Condition3.Items.AddRange(InputTags)
+        Condition4.Items.AddRange(InputTags)
 
-        Dim Options2(Output_Names.Items.Count - 1) As Object
-        Output_Names.Items.CopyTo(Options2, 0)
-        Condition1.Items.AddRange(Options2)
-        Condition2.Items.AddRange(Options2)
-        Condition3.Items.AddRange(Options2)
-        Condition4.Items.AddRange(Options2)
+        Dim OutputTags(Output_Names.Items.Count - 1) As Object
+        Output_Names.Items.CopyTo(OutputTags, 0)
+        Condition1.Items.AddRange(OutputTags)
+        Condition2.Items.AddRange(OutputTags)
+        Condition3.Items.AddRange(OutputTags)
+        Condition4.Items.AddRange(OutputTags)
         ' Targets are offered from outputs and memory only, never from inputs.
-        SetBitTo.Items.AddRange(Options2)
+        SetBitTo.Items.AddRange(OutputTags)
 
-        Dim Options3(Memory_Names.Items.Count - 1) As Object
-        Memory_Names.Items.CopyTo(Options3, 0)
-        Condition1.Items.AddRange(Options3)
-        Condition2.Items.AddRange(Options3)
-        Condition3.Items.AddRange(Options3)
-        Condition4.Items.AddRange(Options3)
-        SetBitTo.Items.AddRange(Options3)
+        Dim MemoryTags(Memory_Names.Items.Count - 1) As Object
+        Memory_Names.Items.CopyTo(MemoryTags, 0)
+        Condition1.Items.AddRange(MemoryTags)
+        Condition2.Items.AddRange(MemoryTags)
+        Condition3.Items.AddRange(MemoryTags)
+        Condition4.Items.AddRange(MemoryTags)
+        SetBitTo.Items.AddRange(MemoryTags)
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
@@ -311,16 +311,16 @@ Public Class Form1
         ' Each alias entry has the form "name = array[slot]", as written by Button20, so splitting
         ' on " = " gives the tag in index 0 and its slot in index 1. Only whole tag names are
         ' replaced, never the tag's text inside a longer name.
-        For Each i1 As Object In Input_Aliased.Items
-            Temparray = Split(i1.ToString(), " = ")
+        For Each Entry As Object In Input_Aliased.Items
+            Temparray = Split(Entry.ToString(), " = ")
             If Temparray(0) <> "" Then Logix_Mid_Bottom.Text = Regex.Replace(Logix_Mid_Bottom.Text, "(?<!\w)" & Regex.Escape(Temparray(0)) & "(?!\w)", Function(m) Temparray(1))
         Next
-        For Each i2 As Object In Memory_Aliased.Items
-            Temparray = Split(i2.ToString(), " = ")
+        For Each Entry As Object In Memory_Aliased.Items
+            Temparray = Split(Entry.ToString(), " = ")
             If Temparray(0) <> "" Then Logix_Mid_Bottom.Text = Regex.Replace(Logix_Mid_Bottom.Text, "(?<!\w)" & Regex.Escape(Temparray(0)) & "(?!\w)", Function(m) Temparray(1))
         Next
-        For Each i3 As Object In Output_Aliased.Items
-            Temparray = Split(i3.ToString(), " = ")
+        For Each Entry As Object In Output_Aliased.Items
+            Temparray = Split(Entry.ToString(), " = ")
             If Temparray(0) <> "" Then Logix_Mid_Bottom.Text = Regex.Replace(Logix_Mid_Bottom.Text, "(?<!\w)" & Regex.Escape(Temparray(0)) & "(?!\w)", Function(m) Temparray(1))
         Next
 
