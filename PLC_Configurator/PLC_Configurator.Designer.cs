@@ -944,8 +944,8 @@ namespace ArduinoPLCConfiguator
             int tabConfiguratorInner = formWidth - 35;
 
             //Arduino Config Tab
-            int tabConfiguratorMiddle_2 = Convert.ToInt32(Math.Round((tabConfiguratorInner / 3.0) - 5));
-            int tabConfiguratorMiddle_3 = Convert.ToInt32(Math.Round(((tabConfiguratorInner - 5) / 2.0)));
+            int tabConfiguratorThird = Convert.ToInt32(Math.Round((tabConfiguratorInner / 3.0) - 5));
+            int tabConfiguratorHalf = Convert.ToInt32(Math.Round(((tabConfiguratorInner - 5) / 2.0)));
             int innerHeight = formHeight - 130;
             int hThirdInner = Convert.ToInt32(Math.Round(innerHeight / 3.0));
             int hInLine1 = hThirdInner * 1 + 5;
@@ -977,26 +977,26 @@ namespace ArduinoPLCConfiguator
             Memory_Names.Location = new System.Drawing.Point(Convert.ToInt32(Math.Round(tabConfiguratorInner / 3.0 * 1 + 5)), 100);
             Output_Names.Location = new System.Drawing.Point(Convert.ToInt32(Math.Round(tabConfiguratorInner / 3.0 * 2 + 5)), 100);
 
-            Input_Names.Size = new System.Drawing.Size(tabConfiguratorMiddle_2, innerHeight - 90);
-            Memory_Names.Size = new System.Drawing.Size(tabConfiguratorMiddle_2, innerHeight - 90);
-            Output_Names.Size = new System.Drawing.Size(tabConfiguratorMiddle_2, innerHeight - 90);
+            Input_Names.Size = new System.Drawing.Size(tabConfiguratorThird, innerHeight - 90);
+            Memory_Names.Size = new System.Drawing.Size(tabConfiguratorThird, innerHeight - 90);
+            Output_Names.Size = new System.Drawing.Size(tabConfiguratorThird, innerHeight - 90);
 
             Aliase_TabControl.Location = new System.Drawing.Point(5, 72);
             Aliase_TabControl.Size = new System.Drawing.Size(tabConfiguratorInner, formHeight - 190);
 
             Input_Name_Aliase.Location = new System.Drawing.Point(0, yLoc);
-            Input_Aliased.Location = new System.Drawing.Point(tabConfiguratorMiddle_3, yLoc);
+            Input_Aliased.Location = new System.Drawing.Point(tabConfiguratorHalf, yLoc);
             Memory_Name_Aliase.Location = new System.Drawing.Point(0, yLoc);
-            Memory_Aliased.Location = new System.Drawing.Point(tabConfiguratorMiddle_3, yLoc);
+            Memory_Aliased.Location = new System.Drawing.Point(tabConfiguratorHalf, yLoc);
             Output_Name_Aliase.Location = new System.Drawing.Point(0, yLoc);
-            Output_Aliased.Location = new System.Drawing.Point(tabConfiguratorMiddle_3, yLoc);
+            Output_Aliased.Location = new System.Drawing.Point(tabConfiguratorHalf, yLoc);
 
-            Input_Name_Aliase.Size = new System.Drawing.Size(tabConfiguratorMiddle_3 - 5, innerHeight - 88);
-            Input_Aliased.Size = new System.Drawing.Size(tabConfiguratorMiddle_3 - 5, innerHeight - 88);
-            Memory_Name_Aliase.Size = new System.Drawing.Size(tabConfiguratorMiddle_3 - 5, innerHeight - 88);
-            Memory_Aliased.Size = new System.Drawing.Size(tabConfiguratorMiddle_3 - 5, innerHeight - 88);
-            Output_Name_Aliase.Size = new System.Drawing.Size(tabConfiguratorMiddle_3 - 5, innerHeight - 88);
-            Output_Aliased.Size = new System.Drawing.Size(tabConfiguratorMiddle_3 - 5, innerHeight - 88);
+            Input_Name_Aliase.Size = new System.Drawing.Size(tabConfiguratorHalf - 5, innerHeight - 88);
+            Input_Aliased.Size = new System.Drawing.Size(tabConfiguratorHalf - 5, innerHeight - 88);
+            Memory_Name_Aliase.Size = new System.Drawing.Size(tabConfiguratorHalf - 5, innerHeight - 88);
+            Memory_Aliased.Size = new System.Drawing.Size(tabConfiguratorHalf - 5, innerHeight - 88);
+            Output_Name_Aliase.Size = new System.Drawing.Size(tabConfiguratorHalf - 5, innerHeight - 88);
+            Output_Aliased.Size = new System.Drawing.Size(tabConfiguratorHalf - 5, innerHeight - 88);
 
             ST_Textbox.Size = new System.Drawing.Size(tabConfiguratorInner - 15, 130);
             Step_Action.Size = new System.Drawing.Size(tabConfiguratorInner - 165, 80);
